@@ -1,0 +1,3 @@
+Public Class FrmH1286MT_設定
+    Inherits System.Windows.Forms.Form
+End Class
