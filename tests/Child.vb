@@ -2,6 +2,8 @@ Imports System.Diagnostics
 Imports System.IO
 Imports System.Reflection
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs each test body in its own Mono process started from a fresh copy of the test folder, so
 ''' the program starts as its Main starts it: settings and definitions under

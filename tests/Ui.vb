@@ -113,4 +113,35 @@ Public Module Ui
         Return strFile
     End Function
 
+    ''' <summary>
+    ''' One data line of the default input definition (96 columns): a valid product, department 10,
+    ''' empty text columns, 0 elsewhere; each "col=value" replaces a column (1-based).
+    ''' </summary>
+    Public Function ProductRow(ParamArray strSet() As String) As String
+        Dim strCol(95) As String
+        For i As Integer = 1 To 96
+            strCol(i - 1) = If({4, 5, 6, 11, 12, 13, 72}.Contains(i), "", "0")
+        Next
+        strCol(1) = "4901234567894"
+        strCol(3) = "テスト商品"
+        strCol(6) = "10"
+        For Each strOne As String In strSet
+            Dim intEq As Integer = strOne.IndexOf("="c)
+            strCol(CInt(strOne.Substring(0, intEq)) - 1) = strOne.Substring(intEq + 1)
+        Next
+        Return String.Join(",", strCol)
+    End Function
+
+    ''' <summary>Writes an input file: a type line, a header line and the rows; gives its path.</summary>
+    Public Function ProductFile(ByVal strName As String, ParamArray strRows() As String) As String
+        Return WriteFile(strName, "商品CSV" & vbCrLf & "店舗,商品,サブ商品,商品名" & vbCrLf & String.Join(vbCrLf, strRows) & vbCrLf)
+    End Function
+
+    ''' <summary>Chooses strFile with F11 and reads it with F10.</summary>
+    Public Sub Import(ByVal frm As mFrmH1286MT, ByVal strFile As String)
+        AnswerFile(strFile)
+        Key(frm, 11)
+        Key(frm, 10)
+    End Sub
+
 End Module
