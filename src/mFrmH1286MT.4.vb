@@ -371,6 +371,7 @@ EXIT_FncCSV_Write_Item:
             Select Case .mintCSV_Read_Status
                 Case 0          '正常終了
                     blnRet = FncCSV_File_Cheak(.mstrCSV_Read_File_Name)
+                    gstrIniCSV_READ_PATHLast = .mstrCSV_Read_Path
                 Case 1          '取消し
                     With gobjCommDB
                         If .FncGET_MSG(21, 21) Then

@@ -56,7 +56,8 @@ Namespace cls共通
             CancelButton = btnCancel
         End Sub
 
-        Private Sub mFrmPassWord_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        Private Sub mFrmPassWord_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+            If Not Visible Then Exit Sub
             mintPassWord = 0
             txtPassWord.Text = ""
             txtPassWord.Focus()

@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Start (JOBS #1), F3 中止, F1 終了, Shift+F1 担当者.</summary>
+
 Public Class StartTests
 
     <Fact>
@@ -12,6 +12,61 @@ Public Class StartTests
                       Assert.True(File.Exists(Path.Combine(AppDir, "INI", "H1286MT_In_商品CSV取込.xml")))
                       Assert.True(File.Exists(Path.Combine(AppDir, "INI", "H1286MT_Out_商品CSV書出.xml")))
                       Assert.True(gdtbTanto.Rows.Count = 2)
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub F3_resets_the_screen_and_the_keys()
+        Child.Run(Sub()
+                      Dim frm = StartProgram()
+                      AnswerFile(ProductFile("in.csv", ProductRow()))
+                      Key(frm, 11)
+                      Assert.Equal("1", frm.lblRead_Co.Text)
+                      Key(frm, 3)
+                      Assert.Equal("", frm.txtCSV_File.Text)
+                      Assert.Equal("", frm.lblRead_Co.Text)
+                      Assert.False(Panel(frm).mcntFPintF_FUNC(10))
+                      Assert.True(Panel(frm).mcntFPintF_FUNC(11))
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub F1_closes_and_saves_staff_level_and_last_folders_to_the_settings()
+        Child.Run(Sub()
+                      Dim frm = StartProgram()
+                      Dim strIn = ProductFile("in.csv", ProductRow())
+                      AnswerFile(strIn)
+                      Key(frm, 11)
+                      Key(frm, 1)
+                      Assert.True(frm.IsDisposed OrElse Not frm.Visible)
+                      Dim objIni As New clsCommDB.mclsCommDB With {.mstrPATH = AppDir}
+                      Assert.True(objIni.pfc共通開始(Nothing))
+                      Assert.Equal("00001", objIni.Xml初期設定.Xml担当者)
+                      Assert.Equal("1", objIni.Xml初期設定.Xml担当Level)
+                      Assert.Equal(Path.GetDirectoryName(strIn), objIni.Xml初期設定.XmlCSV_READ_PATHLast)
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ShiftF1_changes_the_staff_after_the_right_password()
+        Child.Run(Sub()
+                      Dim frm = StartProgram()
+                      For Each strPass In {"1111", "1234"}
+                          Dim strOne = strPass
+                          Answer(Of frmMASTER_GET.mfrmMASTER_GET)(Sub(f)
+                                                                      f.lstMaster.SelectedIndex = 1
+                                                                      f.btnOK.PerformClick()
+                                                                  End Sub)
+                          Answer(Of cls共通.mFrmPassWord)(Sub(f)
+                                                             f.txtPassWord.Text = strOne
+                                                             f.btnOK.PerformClick()
+                                                         End Sub)
+                      Next
+                      ShiftKey(frm, 1)
+                      Assert.Equal({"パスワードが違います。担当者入力できません"}, Messages)
+                      Assert.Equal("00002", frm.CntHP.mcntHP_NAME(8))
+                      Assert.Equal("佐藤花子", frm.CntHP.mcntHP_NAME(9))
+                      Assert.Equal(5, gintIni担当Level)
                   End Sub)
     End Sub
 
