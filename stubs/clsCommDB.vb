@@ -188,8 +188,9 @@ Namespace clsCommDB
         ''' <summary>Writes one line to mstrCSV_Write_File_Name: a new file unless blnAppend.</summary>
         Public Function pfcCSV_Write_Item(ByVal strPGMID As String, ByVal blnAppend As Boolean, ByVal strLine As String) As Boolean
             Try
-                Using sw As New StreamWriter(mstrCSV_Write_File_Name, blnAppend, Encoding.Default)
-                    sw.Write(strLine & vbCrLf)
+                Dim bytLine() As Byte = Encoding.Default.GetBytes(strLine & vbCrLf)
+                Using fs As New FileStream(mstrCSV_Write_File_Name, If(blnAppend, FileMode.Append, FileMode.Create))
+                    fs.Write(bytLine, 0, bytLine.Length)
                 End Using
                 Return True
             Catch ex As Exception

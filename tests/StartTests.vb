@@ -70,4 +70,20 @@ Public Class StartTests
                   End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Store_picker_shows_the_chosen_store_names()
+        Child.Run(Sub()
+                      Dim frm = StartProgram()
+                      Answer(Of Frm店舗選択.mFrm店舗選択)(Sub(f)
+                                                           f.clbTenpo.SetItemChecked(0, True)
+                                                           f.clbTenpo.SetItemChecked(2, True)
+                                                           f.btnOK.PerformClick()
+                                                       End Sub)
+                      GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.lblTenpo, {EventArgs.Empty})
+                      Assert.Equal("本店,港町店,", frm.lblTenpoNM.Text)
+                      Key(frm, 3)
+                      Assert.False(gFrm店舗選択.mudtTENPO_SET.Any(Function(t) t.blnTSEL))
+                  End Sub)
+    End Sub
+
 End Class
