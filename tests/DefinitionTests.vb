@@ -4,26 +4,6 @@ Imports System.Text
 ''' <summary>Shift+F7 ＩＮ変更, Shift+F8 ＩＮ定義, Shift+F9 Ｏｕｔ変更, Shift+F10 Ｏｕｔ定義 (JOBS #13-#16).</summary>
 Public Class DefinitionTests
 
-    ''' <summary>A data line of intCols columns: 商品 4901234567894 in column 2, 部門 10 in column 7,
-    ''' empty elsewhere; then (column, value) pairs.</summary>
-    Private Shared Function Row(ByVal intCols As Integer, ByVal ParamArray objSet() As Object) As String
-        Dim strCol(intCols - 1) As String
-        For i As Integer = 0 To intCols - 1
-            strCol(i) = ""
-        Next
-        strCol(1) = "4901234567894"
-        strCol(6) = "10"
-        For i As Integer = 0 To objSet.Length - 1 Step 2
-            strCol(CInt(objSet(i)) - 1) = CStr(objSet(i + 1))
-        Next
-        Return String.Join(",", strCol)
-    End Function
-
-    ''' <summary>An input file with a type line, a header line and the data lines.</summary>
-    Private Shared Function InFile(ByVal ParamArray strRows() As String) As String
-        Return WriteFile("in.csv", "種別" & vbCrLf & "見出し" & vbCrLf & String.Join(vbCrLf, strRows) & vbCrLf)
-    End Function
-
     <Fact>
     Public Sub ShiftF7_moves_an_item_switches_its_check_and_the_type_row_and_F10_reads_the_new_column()
         Child.Run(Sub()
@@ -48,7 +28,7 @@ Public Class DefinitionTests
                       Assert.Equal("種別の行はありません。", frm.lblIn種別.Text)
 
                       ' no type line now; 部門 99 is no department of the master, but its check is off
-                      AnswerFile(WriteFile("in.csv", "見出し" & vbCrLf & Row(97, 7, "", 97, "99") & vbCrLf))
+                      AnswerFile(WriteFile("in.csv", "見出し" & vbCrLf & ProductRow("7=") & ",99" & vbCrLf))
                       Key(frm, 11)
                       Key(frm, 10)
                       Assert.Equal(99, gudtSYOHN(1).mintBUMON)
@@ -101,7 +81,7 @@ Public Class DefinitionTests
                       ShiftKey(frm, 9)
                       Assert.Equal(97, gintOutMax_colam)
 
-                      AnswerFile(InFile(Row(96, 4, "のり塩")))
+                      AnswerFile(ProductFile("in.csv", ProductRow("4=のり塩")))
                       Key(frm, 11)
                       Key(frm, 10)
                       Dim strOut As String = Path.Combine(AppDir, "out.csv")
@@ -145,7 +125,7 @@ Public Class DefinitionTests
     Public Sub An_item_switched_off_leaves_the_highest_column_and_the_row_check()
         Child.Run(Sub()
                       Dim frm = StartProgram()
-                      Dim strFile As String = InFile(Row(95))
+                      Dim strFile As String = ProductFile("in.csv", String.Join(",", ProductRow().Split(","c).Take(95)))
                       AnswerFile(strFile)
                       Key(frm, 11)
                       Assert.Contains(Messages, Function(m) m.Contains("95 カラムしかありません"))
@@ -176,7 +156,7 @@ Public Class DefinitionTests
                       ShiftKey(frm, 7)
                       Assert.Equal(1, gudt項目Data_In(3).intSyohnAuto)
 
-                      AnswerFile(InFile(Row(96, 2, ""), Row(96, 2, "")))
+                      AnswerFile(ProductFile("in.csv", ProductRow("2="), ProductRow("2=")))
                       Key(frm, 11)
                       Key(frm, 10)
                       Assert.Equal(2000000000022L, gudtSYOHN(1).mlngCD)
