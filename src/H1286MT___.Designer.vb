@@ -1154,7 +1154,7 @@ Partial Class FrmH1286MT_変更
         Me.txtSyubetu_Nm.NnsErrValue = False
         Me.txtSyubetu_Nm.NnsExitCheck = True
         Me.txtSyubetu_Nm.NnsFormat = ""
-        Me.txtSyubetu_Nm.NnsMaxByte = C_FOut書出
+        Me.txtSyubetu_Nm.NnsMaxByte = 10
         Me.txtSyubetu_Nm.NnsMaxValue = New Decimal(New Integer() {99999999, 0, 0, 0})
         Me.txtSyubetu_Nm.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txtSyubetu_Nm.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.通常

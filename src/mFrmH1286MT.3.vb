@@ -61,6 +61,7 @@ Partial Public Class mFrmH1286MT
                 ' F5, F6 and F7 open the same print form. Only gintPrintType differs: 1, 2 or 3.
                 gintPrintType = 1
                 FrmRptPrint.ShowDialog()
+                FrmRptPrint.Dispose()
                 FrmRptPrint = Nothing
             Case 6
                 Dim FrmRptPrint As mFrmRptPrint
@@ -76,6 +77,7 @@ Partial Public Class mFrmH1286MT
                 ' dialog opens. Message 25 replaces it after the dialog closes.
                 CntFP.Refresh()
                 FrmRptPrint.ShowDialog()
+                FrmRptPrint.Dispose()
                 FrmRptPrint = Nothing
                 With gobjCommDB
                     If .FncGET_MSG(25, 25) Then
@@ -98,6 +100,7 @@ Partial Public Class mFrmH1286MT
                 If intRC = 0 Then
                     gintPrintType = 3
                     FrmRptPrint.ShowDialog()
+                    FrmRptPrint.Dispose()
                     FrmRptPrint = Nothing
                 End If
             Case 8
@@ -203,6 +206,7 @@ Partial Public Class mFrmH1286MT
                 Frm.gblnRead_only = False
                 Frm.gblnIn処理 = True
                 subFrm変更_In(Frm)
+                Frm.Dispose()
                 Frm = Nothing
                 CntFP.cntsubFP_Disp(1)
 
@@ -213,6 +217,7 @@ Partial Public Class mFrmH1286MT
                 Frm.gblnRead_only = True
                 Frm.gblnIn処理 = True
                 subFrm変更_In(Frm)
+                Frm.Dispose()
                 Frm = Nothing
                 CntFP.cntsubFP_Disp(1)
 
@@ -223,6 +228,7 @@ Partial Public Class mFrmH1286MT
                 Frm.gblnRead_only = False
                 Frm.gblnIn処理 = False
                 subFrm変更_Out(Frm)
+                Frm.Dispose()
                 Frm = Nothing
                 CntFP.cntsubFP_Disp(1)
 
@@ -233,6 +239,7 @@ Partial Public Class mFrmH1286MT
                 Frm.gblnRead_only = True
                 Frm.gblnIn処理 = False
                 subFrm変更_Out(Frm)
+                Frm.Dispose()
                 Frm = Nothing
                 CntFP.cntsubFP_Disp(1)
         End Select

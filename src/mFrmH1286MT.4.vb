@@ -364,7 +364,7 @@ EXIT_FncCSV_Write_Item:
                 .mstrCSV_Raed_Name = "商品CSV取込_H1286MT_IN_.csv"
             End If
 
-            .mstrCSV_Read_Title = Replace(Replace(gInHeaderTitle, "　", ""), " ", "") & "_" & gstrPGMID & ".csv"
+            .mstrCSV_Read_File_Name = Replace(Replace(gInHeaderTitle, "　", ""), " ", "") & "_" & gstrPGMID & ".csv"
             .pfcCSV_READ_Main()
 
             ' Status 3 returns False without showing a message.
