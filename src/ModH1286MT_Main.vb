@@ -13,7 +13,7 @@ Module ModH1286MT_Main
     Public gintIni端末 As Integer
     Public gstrIni端末名称 As String
     Public glngIni担当者 As Long
-    Public gintInt複数起動 As Integer
+    Public gintIni複数起動 As Integer
     Public gstrIniオラクル As String
     Public gstrIniCSV_READ_PATH As String
     Public gstrIniCSV_READ_PATHLast As String
@@ -345,7 +345,7 @@ Module ModH1286MT_Main
 
     '確認リスト変数
     Public gstrCSV_File_Name As String
-    Public gstrCSV_File_Co As Integer
+    Public gintCSV_File_Co As Integer
     Public gintOK_Co As Integer
     Public gintNG_Co As Integer
     Public gintWrite_Co As Integer

@@ -12,9 +12,9 @@ Partial Public Class mFrmH1286MT
     '*        strData : 読込データ                                                  *
     '*  返り値　：　正常     -> True                                                 *
     '********************************************************************************
-    Private Function FncFncCSV_Data_Set(ByVal intLine As Integer, ByVal intXml As Integer, ByVal strData As String) As Boolean
+    Private Function FncCSV_Data_Set(ByVal intLine As Integer, ByVal intXml As Integer, ByVal strData As String) As Boolean
 
-        Dim intRc As Boolean = True                                     '関数戻り値
+        Dim blnRtn As Boolean = True                                     '関数戻り値
 
         Dim intI As Integer = 0                                         'ﾙｰﾌﾟ変数
         Dim intW As Integer = 0
@@ -472,7 +472,7 @@ Partial Public Class mFrmH1286MT
 
         ' The result is always True. Validation failures are reported only through mintERR and
         ' mstrErr on the record, so callers must read those fields.
-        Return intRc
+        Return blnRtn
 
     End Function
 #End Region

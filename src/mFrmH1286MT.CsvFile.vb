@@ -268,14 +268,14 @@ EXIT_FRM変更_Out:
         CntFP.mcntFPintPbar(1) = 0
         CntFP.cntsubFP_Disp(6)
 
-        Dim lngI As Integer = 0
-        For lngI = 1 To gudtSYOHN.Length - 1
-            With gudtSYOHN(lngI)
+        Dim intI As Integer = 0
+        For intI = 1 To gudtSYOHN.Length - 1
+            With gudtSYOHN(intI)
                 strW = ""
                 ' Only rows marked with an error go to the error file. The row number written is
                 ' the array index.
                 If .mintERR <> 0 Then
-                    strW = strW & Format(lngI, "#0") & ","  '行番号
+                    strW = strW & Format(intI, "#0") & ","  '行番号
                     If CInt(gudt項目Data_In(2).intFlag) = 1 Then
                         strW = strW & Format(.mintTENPO, "#0") & ","  '店番
                     End If
@@ -289,14 +289,14 @@ EXIT_FRM変更_Out:
                         blnRtn = False
                         GoTo EXIT_FncCSV_Write_Item
                     End If
-                    CntFP.mcntFPintPbar(1) = lngI
+                    CntFP.mcntFPintPbar(1) = intI
                     CntFP.cntsubFP_Disp(6)
                 End If
             End With
-        Next lngI
-        ' After the For loop, lngI is one past the last index, so lngI - 1 fills the bar. With no
+        Next intI
+        ' After the For loop, intI is one past the last index, so intI - 1 fills the bar. With no
         ' rows it shows 0. This step is skipped when a write fails.
-        CntFP.mcntFPintPbar(1) = lngI - 1
+        CntFP.mcntFPintPbar(1) = intI - 1
         CntFP.cntsubFP_Disp(6)
         Me.CntFP.Refresh()
 
@@ -470,7 +470,7 @@ EXIT_fncCSV検索処理_Go:
                 blnRet = False
             Else
                 ' The count kept here is what the import step expects to read later.
-                gstrCSV_File_Co = intLine
+                gintCSV_File_Co = intLine
             End If
         End If
         Return blnRet

@@ -132,21 +132,21 @@ Partial Public Class mFrmH1286MT
                 'バイトチェック
                 If FncByte_check(strData, intByte, intNumeric) = True Then
                     'OK 'データセット
-                    FncFncCSV_Data_Set(intLine, intXml, strData)
+                    FncCSV_Data_Set(intLine, intXml, strData)
                 Else
                     'Byte NG
-                    FncFncCSV_Data_Set(intLine, 190, "1")
-                    FncFncCSV_Data_Set(intLine, 191, strName & "(B)")
+                    FncCSV_Data_Set(intLine, 190, "1")
+                    FncCSV_Data_Set(intLine, 191, strName & "(B)")
                 End If
             Else
                 'zero NG
-                FncFncCSV_Data_Set(intLine, 190, "1")
-                FncFncCSV_Data_Set(intLine, 191, strName & "(Z)")
+                FncCSV_Data_Set(intLine, 190, "1")
+                FncCSV_Data_Set(intLine, 191, strName & "(Z)")
             End If
         Else
             '数値 NG
-            FncFncCSV_Data_Set(intLine, 190, "1")
-            FncFncCSV_Data_Set(intLine, 191, strName & "(N)")
+            FncCSV_Data_Set(intLine, 190, "1")
+            FncCSV_Data_Set(intLine, 191, strName & "(N)")
         End If
 
         ' Always returns True. A rejected value is recorded instead by setting item 190 to "1" and

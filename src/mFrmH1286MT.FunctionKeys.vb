@@ -95,8 +95,8 @@ Partial Public Class mFrmH1286MT
                 End With
                 CntFP.cntsubFP_Disp(5)
 
-                ' The PDF print dialog opens only when subPDFFile_Out returns 0.
-                intRC = subPDFFile_Out()
+                ' The PDF print dialog opens only when FncPDFFile_Out returns 0.
+                intRC = FncPDFFile_Out()
                 If intRC = 0 Then
                     gintPrintType = 3
                     FrmRptPrint.ShowDialog()
@@ -113,7 +113,7 @@ Partial Public Class mFrmH1286MT
                     Exit Sub
                 End If
                 txtCSV_File.Text = gstrCSV_File_Name
-                lblRead_Co.Text = Format(gstrCSV_File_Co, "#,##0")
+                lblRead_Co.Text = Format(gintCSV_File_Co, "#,##0")
 
                 ' After a file is chosen, only F1, F3 and F10 stay enabled. The order is forced:
                 ' F11 selects, F10 reads and counts, F12 applies.

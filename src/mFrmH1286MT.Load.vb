@@ -95,7 +95,7 @@ Partial Public Class mFrmH1286MT
         '  担当者コード
         glngIni担当者 = CLng(gobjCommDB.Xml初期設定.Xml担当者)
         '  複数起動
-        gintInt複数起動 = CInt(gobjCommDB.Xml初期設定.Xml複数起動)
+        gintIni複数起動 = CInt(gobjCommDB.Xml初期設定.Xml複数起動)
         '  オラクル使用
         gstrIniオラクル = gobjCommDB.Xml初期設定.Xmlオラクル
         'CSV-Read パス

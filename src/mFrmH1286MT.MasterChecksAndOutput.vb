@@ -528,7 +528,7 @@ Partial Public Class mFrmH1286MT
     '/// PDF書出し
     '/// </summary>
     '/// <remarks></remarks>
-    Private Function subPDFFile_Out() As Integer
+    Private Function FncPDFFile_Out() As Integer
 
         Dim sCSVfile As String
         Dim iRC As Integer

@@ -74,7 +74,7 @@ Public Class mFrmRptPrint
     '****************************************************************************
     Private Function fncErrTable() As DataTable
         Dim dtbErr As New DataTable
-        Dim lngI As Integer
+        Dim intI As Integer
         Dim strErr As String
 
         With gudt帳票ヘッダー項目Data_In(0)
@@ -90,11 +90,11 @@ Public Class mFrmRptPrint
             dtbErr.Columns.Add("ERR").Caption = Trim(.mstrHeaderNm6)
         End With
 
-        For lngI = 1 To gudtSYOHN.Length - 1
-            With gudtSYOHN(lngI)
+        For intI = 1 To gudtSYOHN.Length - 1
+            With gudtSYOHN(intI)
                 If .mintERR <> 0 Then
                     Dim dtrW As DataRow = dtbErr.NewRow
-                    dtrW("LINE") = Format(lngI, "#0")       '行番号
+                    dtrW("LINE") = Format(intI, "#0")       '行番号
                     If dtbErr.Columns.Contains("TENPO") Then
                         dtrW("TENPO") = Format(.mintTENPO, "#0")    '店番
                     End If
@@ -112,7 +112,7 @@ Public Class mFrmRptPrint
                     dtbErr.Rows.Add(dtrW)
                 End If
             End With
-        Next lngI
+        Next intI
         Return dtbErr
     End Function
 
