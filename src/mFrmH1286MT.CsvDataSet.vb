@@ -16,8 +16,6 @@ Partial Public Class mFrmH1286MT
 
         Dim blnRtn As Boolean = True                                     '関数戻り値
 
-        Dim intI As Integer = 0                                         'ﾙｰﾌﾟ変数
-        Dim intW As Integer = 0
         Dim strW As String = ""
         Dim intChk As Integer = 0
 

@@ -131,7 +131,6 @@ EXIT_FRM変更_Out:
     End Sub
 
     Private Sub subＣＳＶ書出処理()
-        Dim strFileName As String
         With gobjCommDB
             If .FncGET_MSG(26, 26) Then
                 CntFP.mcntFPstrMsg = .mstrMsg_1
@@ -153,7 +152,6 @@ EXIT_FRM変更_Out:
         gobjCommDB.mstrCSV_Write_Filter_Chk = ".CSV"
         'ﾌｧｲﾙ選択（共通）
         gobjCommDB.pfcCSV_Write_Main()
-        strFileName = gobjCommDB.mstrCSV_Write_File_Name
         Select Case gobjCommDB.mintCSV_Write_Status
             Case 0          '正常終了
                 ' The last-used write folder is remembered only when the header, the headings and
@@ -234,10 +232,10 @@ EXIT_FRM変更_Out:
             ' The store and department columns use the same flag tests as fncCSV_Write_Item. If
             ' one is changed, change the other, or the error file's headings and data will no
             ' longer line up.
-            If CInt(gudt項目Data_In(2).intFlag) = 1 Then
+            If gudt項目Data_In(2).intFlag = 1 Then
                 strW = strW & .mstrHeaderNm2 & ","  'カラム名
             End If
-            If CInt(gudt項目Data_In(8).intFlag) = 1 Then
+            If gudt項目Data_In(8).intFlag = 1 Then
                 strW = strW & .mstrHeaderNm3 & ","  'カラム名
             End If
             strW = strW & .mstrHeaderNm4 & ","  'カラム名
@@ -276,10 +274,10 @@ EXIT_FRM変更_Out:
                 ' the array index.
                 If .mintERR <> 0 Then
                     strW = strW & Format(intI, "#0") & ","  '行番号
-                    If CInt(gudt項目Data_In(2).intFlag) = 1 Then
+                    If gudt項目Data_In(2).intFlag = 1 Then
                         strW = strW & Format(.mintTENPO, "#0") & ","  '店番
                     End If
-                    If CInt(gudt項目Data_In(8).intFlag) = 1 Then
+                    If gudt項目Data_In(8).intFlag = 1 Then
                         strW = strW & Format(.mintBUMON, "#0") & ","  '部門番号
                     End If
                     strW = strW & Format(.mlngCD, "#0") & ","   '商品コード
@@ -430,7 +428,7 @@ EXIT_fncCSV検索処理_Go:
             End If
             If intLine = 1 Then
                 If gintIn1LineFlag <= 0 And gintIn2LineFlag <= 0 Then
-                    If resultArray.Length < CInt(gintInMax_colam) Then
+                    If resultArray.Length < gintInMax_colam Then
                         MsgBox("ファイルフォーマットエラーがありました" & vbCrLf & vbCrLf & "行番号 : " & Format(intLine, "#0") & vbCrLf & "カラムが : " & Format((resultArray.Length), "#0") & " カラムしかありません。")
                         blnRet = False
                         Exit Do
@@ -439,7 +437,7 @@ EXIT_fncCSV検索処理_Go:
             End If
             If intLine = 2 Then
                 If gintIn1LineFlag <= 0 Or gintIn2LineFlag <= 0 Then
-                    If resultArray.Length < CInt(gintInMax_colam) Then
+                    If resultArray.Length < gintInMax_colam Then
                         MsgBox("ファイルフォーマットエラーがありました" & vbCrLf & vbCrLf & "行番号 : " & Format(intLine, "#0") & vbCrLf & "カラムが : " & Format((resultArray.Length), "#0") & " カラムしかありません。")
                         blnRet = False
                         Exit Do
@@ -447,7 +445,7 @@ EXIT_fncCSV検索処理_Go:
                 End If
             End If
             If intLine > 2 Then
-                If resultArray.Length < CInt(gintInMax_colam) Then
+                If resultArray.Length < gintInMax_colam Then
                     MsgBox("ファイルフォーマットエラーがありました" & vbCrLf & vbCrLf & "行番号 : " & Format(intLine, "#0") & vbCrLf & "カラムが : " & Format((resultArray.Length), "#0") & " カラムしかありません。")
                     blnRet = False
                     Exit Do
@@ -459,10 +457,10 @@ EXIT_fncCSV検索処理_Go:
         ' with both flags set gives 10. A file holding only header lines, or no lines, is refused.
         If blnRet = True Then
             gstrCSV_File_Name = strFile
-            If CInt(gintIn1LineFlag) > 0 Then
+            If gintIn1LineFlag > 0 Then
                 intLine = intLine - 1
             End If
-            If CInt(gintIn2LineFlag) > 0 Then
+            If gintIn2LineFlag > 0 Then
                 intLine = intLine - 1
             End If
             If intLine < 1 Then
@@ -483,7 +481,6 @@ EXIT_fncCSV検索処理_Go:
     Private Function FncCSV読込処理(ByVal strFile As String) As Boolean
         Dim blnRet As Boolean
         Dim strRead As String
-        Dim resultArray() As String
         Dim reader As New System.IO.StreamReader(strFile, Encoding.Default)
 
         gintOK_Co = 0
@@ -503,7 +500,6 @@ EXIT_fncCSV検索処理_Go:
         CntFP.cntsubFP_Disp(6)
         Do While reader.Peek <> -1
             strRead = reader.ReadLine()
-            resultArray = Split(strRead, ",")
 
             intLine = intLine + 1
             If intLine = 1 Then

@@ -301,7 +301,7 @@ Partial Public Class mFrmH1286MT
             .mdecZUKEI = 0
             ' This field and mstrErr get a single space rather than the empty string used for the
             ' other text fields. Keep that difference when editing the reset.
-            .mstrOPEN1 = CStr(" ")
+            .mstrOPEN1 = " "
             .mintKINKYU = 0
             .mintKDATE = 0
             .mdecHUkin1 = 0
@@ -329,7 +329,7 @@ Partial Public Class mFrmH1286MT
             ' The error flag and its text are cleared together, so a line starts with no error
             ' from an earlier record.
             .mintERR = 0
-            .mstrErr = CStr(" ")
+            .mstrErr = " "
         End With
     End Sub
 

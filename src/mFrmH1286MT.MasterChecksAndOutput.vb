@@ -530,7 +530,6 @@ Partial Public Class mFrmH1286MT
     '/// <remarks></remarks>
     Private Function FncPDFFile_Out() As Integer
 
-        Dim sCSVfile As String
         Dim iRC As Integer
 
         With gobjCommDB
@@ -545,7 +544,6 @@ Partial Public Class mFrmH1286MT
             Call .pfcCSV_Write_Main()
         End With
 
-        sCSVfile = gobjCommDB.mstrCSV_Write_File_Name
         iRC = gobjCommDB.mintCSV_Write_Status
 
         Select Case iRC
@@ -596,7 +594,6 @@ Partial Public Class mFrmH1286MT
     '/// </summary>
     Private Sub sub実行処理()
 
-        Dim sCSVfile As String
         Dim iRC As Integer
 
         With gobjCommDB
@@ -625,7 +622,6 @@ Partial Public Class mFrmH1286MT
             Call .pfcCSV_Write_Main()
         End With
 
-        sCSVfile = gobjCommDB.mstrCSV_Write_File_Name
         iRC = gobjCommDB.mintCSV_Write_Status
 
         Select Case iRC
@@ -857,11 +853,9 @@ Partial Public Class mFrmH1286MT
     '/// </summary>
     Private Function Fnc実行Write_Item_main(intI As Integer) As Boolean
 
-        Dim rtn As Boolean
         Dim bufWork As String
 
 
-        rtn = True
         bufWork = ""
 
         bufWork = FncLine_Item_Get(intI)

@@ -20,221 +20,217 @@ Partial Public Class mFrmH1286MT
     Private Function FncItem_Get(ByVal intLine As Integer, ByVal intJ As Integer) As String
         ' Returns one export column for product row intLine as text. Columns 2 to 97 are mapped;
         ' any other intJ, including 1, falls through and returns an empty string.
-        Dim FncItem_GetRtn As String
-
-        FncItem_GetRtn = ""
+        FncItem_Get = ""
 
         Select Case intJ
             Case 2
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintTENPO, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintTENPO, "0")
             Case 3
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mlngCD, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mlngCD, "0")
             Case 4
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mlngSCD, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mlngSCD, "0")
             Case 5
                 ' Text fields are trimmed at both ends, so padded values are exported without
                 ' their leading or trailing spaces.
-                FncItem_GetRtn = Trim(gudtSYOHN(intLine).mstrNM)
+                FncItem_Get = Trim(gudtSYOHN(intLine).mstrNM)
             Case 6
-                FncItem_GetRtn = Trim(gudtSYOHN(intLine).mstrKANA)
+                FncItem_Get = Trim(gudtSYOHN(intLine).mstrKANA)
             Case 7
-                FncItem_GetRtn = Trim(gudtSYOHN(intLine).mstrKIKAKU)
+                FncItem_Get = Trim(gudtSYOHN(intLine).mstrKIKAKU)
             Case 8
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintBUMON, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintBUMON, "0")
             Case 9
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintMAKER, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintMAKER, "0")
             Case 10
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintCLASS, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintCLASS, "0")
             Case 11
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintREPOT, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintREPOT, "0")
             Case 12
-                FncItem_GetRtn = Trim(gudtSYOHN(intLine).mstrHINBAN)
+                FncItem_Get = Trim(gudtSYOHN(intLine).mstrHINBAN)
             Case 13
-                FncItem_GetRtn = Trim(gudtSYOHN(intLine).mstrCOLOR)
+                FncItem_Get = Trim(gudtSYOHN(intLine).mstrCOLOR)
             Case 14
-                FncItem_GetRtn = Trim(gudtSYOHN(intLine).mstrSSIZE)
+                FncItem_Get = Trim(gudtSYOHN(intLine).mstrSSIZE)
             Case 15
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintURITAX, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintURITAX, "0")
             Case 16
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintSIRTAX, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintSIRTAX, "0")
             Case 17
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintITAK, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintITAK, "0")
             Case 18
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintSETKUB, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintSETKUB, "0")
             Case 19
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintNKUBN1, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintNKUBN1, "0")
             Case 20
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintNKUBN2, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintNKUBN2, "0")
             Case 21
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintPBAISU, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintPBAISU, "0")
             Case 22
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintMIX, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintMIX, "0")
             Case 23
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintTANABAN, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintTANABAN, "0")
             Case 24
                 ' mlngTANTO is narrowed from Long to Integer here, so a value above 2147483647 or
                 ' below -2147483648 throws OverflowException.
-                FncItem_GetRtn = Format(CInt(gudtSYOHN(intLine).mlngTANTO), "0")
+                FncItem_Get = Format(CInt(gudtSYOHN(intLine).mlngTANTO), "0")
             Case 25
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintSYUKYU, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintSYUKYU, "0")
             Case 26
                 ' The format "0" on a decimal field rounds it to a whole number, so 12.7 is
                 ' written as "13". The fraction is lost in the CSV.
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecDOSUU, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecDOSUU, "0")
             Case 27
                 ' The format "0.00" always writes two decimals, so 1.5 becomes "1.50" and 3.14159
                 ' becomes "3.14".
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecYOURYOU, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecYOURYOU, "0.00")
             Case 28
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecIRISUU, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecIRISUU, "0")
             Case 29
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintTANI, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintTANI, "0")
             Case 30
                 ' CInt rounds to the nearest integer, with halves going to the even neighbour, so
                 ' 2.5 becomes "2" and 3.5 becomes "4". A value outside the Integer range throws
                 ' OverflowException instead of being written.
-                FncItem_GetRtn = Format(CInt(gudtSYOHN(intLine).mdecTEIKA), "0")
+                FncItem_Get = Format(CInt(gudtSYOHN(intLine).mdecTEIKA), "0")
             Case 31
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecIDKIN, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecIDKIN, "0.00")
             Case 32
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintSIIRE, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintSIIRE, "0")
             Case 33
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecUKINS, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecUKINS, "0")
             Case 34
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecUKIN, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecUKIN, "0")
             Case 35
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecDKINS, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecDKINS, "0.00")
             Case 36
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecDKIN, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecDKIN, "0.00")
             Case 37
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecTUKINS, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecTUKINS, "0")
             Case 38
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecTUKIN, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecTUKIN, "0")
             Case 39
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecTDKINS, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecTDKINS, "0.00")
             Case 40
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecTDKIN, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecTDKIN, "0.00")
             Case 41
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintSIIRE1, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintSIIRE1, "0")
             Case 42
                 ' Columns 42, 43, 47, 48 and 51 to 53 also pass through CInt, so they follow the
                 ' same half-to-even rounding and Integer range limit as column 30.
-                FncItem_GetRtn = Format(CInt(gudtSYOHN(intLine).mdecUKINS1), "0")
+                FncItem_Get = Format(CInt(gudtSYOHN(intLine).mdecUKINS1), "0")
             Case 43
-                FncItem_GetRtn = Format(CInt(gudtSYOHN(intLine).mdecUKIN1), "0")
+                FncItem_Get = Format(CInt(gudtSYOHN(intLine).mdecUKIN1), "0")
             Case 44
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecDKINS1, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecDKINS1, "0.00")
             Case 45
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecDKIN1, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecDKIN1, "0.00")
             Case 46
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintSIIRE2, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintSIIRE2, "0")
             Case 47
-                FncItem_GetRtn = Format(CInt(gudtSYOHN(intLine).mdecUKINS2), "0")
+                FncItem_Get = Format(CInt(gudtSYOHN(intLine).mdecUKINS2), "0")
             Case 48
-                FncItem_GetRtn = Format(CInt(gudtSYOHN(intLine).mdecUKIN2), "0")
+                FncItem_Get = Format(CInt(gudtSYOHN(intLine).mdecUKIN2), "0")
             Case 49
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecDKINS2, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecDKINS2, "0.00")
             Case 50
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecDKIN2, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecDKIN2, "0.00")
             Case 51
-                FncItem_GetRtn = Format(CInt(gudtSYOHN(intLine).mdecKUKIN1), "0")
+                FncItem_Get = Format(CInt(gudtSYOHN(intLine).mdecKUKIN1), "0")
             Case 52
-                FncItem_GetRtn = Format(CInt(gudtSYOHN(intLine).mdecKUKIN2), "0")
+                FncItem_Get = Format(CInt(gudtSYOHN(intLine).mdecKUKIN2), "0")
             Case 53
-                FncItem_GetRtn = Format(CInt(gudtSYOHN(intLine).mdecKUKIN3), "0")
+                FncItem_Get = Format(CInt(gudtSYOHN(intLine).mdecKUKIN3), "0")
             Case 54
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintUDATE, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintUDATE, "0")
             Case 55
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintSSDATE, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintSSDATE, "0")
             Case 56
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintESDATE, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintESDATE, "0")
             Case 57
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintCOLONO, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintCOLONO, "0")
             Case 58
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintSIZENO, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintSIZENO, "0")
             Case 59
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintKISETU, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintKISETU, "0")
             Case 60
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintGENKA, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintGENKA, "0")
             Case 61
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintPRES, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintPRES, "0")
             Case 62
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintKIKAKCD1, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintKIKAKCD1, "0")
             Case 63
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintKIKAKCD2, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintKIKAKCD2, "0")
             Case 64
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintKIKAKCD3, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintKIKAKCD3, "0")
             Case 65
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintKIKAKCD4, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintKIKAKCD4, "0")
             Case 66
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintKIKAKCD5, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintKIKAKCD5, "0")
             Case 67
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintKIKAKCD6, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintKIKAKCD6, "0")
             Case 68
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintHINKUBN1, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintHINKUBN1, "0")
             Case 69
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintHINKUBN2, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintHINKUBN2, "0")
             Case 70
                 ' CLng is used here rather than CInt, so this column accepts values beyond the
                 ' Integer range before rounding.
-                FncItem_GetRtn = Format(CLng(gudtSYOHN(intLine).mdecZKOSU), "0")
+                FncItem_Get = Format(CLng(gudtSYOHN(intLine).mdecZKOSU), "0")
             Case 71
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecZDKEI, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecZDKEI, "0.00")
             Case 72
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecZUKEI, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecZUKEI, "0")
             Case 73
-                FncItem_GetRtn = Trim(gudtSYOHN(intLine).mstrOPEN1)
+                FncItem_Get = Trim(gudtSYOHN(intLine).mstrOPEN1)
             Case 74
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintKINKYU, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintKINKYU, "0")
             Case 75
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintKDATE, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintKDATE, "0")
             Case 76
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecHUkin1, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecHUkin1, "0.00")
             Case 77
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecHUkin1S, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecHUkin1S, "0.00")
             Case 78
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecHUkin2, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecHUkin2, "0.00")
             Case 79
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecHUkin2S, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecHUkin2S, "0.00")
             Case 80
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecHUkin3, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecHUkin3, "0.00")
             Case 81
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecHUkin3S, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecHUkin3S, "0.00")
             Case 82
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecHUkin4, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecHUkin4, "0.00")
             Case 83
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecHUkin4S, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecHUkin4S, "0.00")
             Case 84
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecHUkin5, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecHUkin5, "0.00")
             Case 85
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecHUkin5S, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecHUkin5S, "0.00")
             Case 86
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecHUkin6, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecHUkin6, "0.00")
             Case 87
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecHUkin6S, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecHUkin6S, "0.00")
             Case 88
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecHUkin7, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecHUkin7, "0.00")
             Case 89
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecHUkin7S, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecHUkin7S, "0.00")
             Case 90
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecHUkin8, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecHUkin8, "0.00")
             Case 91
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecHUkin8S, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecHUkin8S, "0.00")
             Case 92
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecHUkin9, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecHUkin9, "0.00")
             Case 93
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecHUkin9S, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecHUkin9S, "0.00")
             Case 94
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecHUkin10, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecHUkin10, "0.00")
             Case 95
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mdecHUkin10S, "0.00")
+                FncItem_Get = Format(gudtSYOHN(intLine).mdecHUkin10S, "0.00")
             Case 96
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintHTDATE, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintHTDATE, "0")
             Case 97
-                FncItem_GetRtn = Format(gudtSYOHN(intLine).mintSMDATE, "0")
+                FncItem_Get = Format(gudtSYOHN(intLine).mintSMDATE, "0")
         End Select
-
-        FncItem_Get = FncItem_GetRtn
 
     End Function
 

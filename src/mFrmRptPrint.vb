@@ -79,10 +79,10 @@ Public Class mFrmRptPrint
 
         With gudt帳票ヘッダー項目Data_In(0)
             dtbErr.Columns.Add("LINE").Caption = Trim(.mstrHeaderNm1)
-            If CInt(gudt項目Data_In(2).intFlag) = 1 Then
+            If gudt項目Data_In(2).intFlag = 1 Then
                 dtbErr.Columns.Add("TENPO").Caption = Trim(.mstrHeaderNm2)
             End If
-            If CInt(gudt項目Data_In(8).intFlag) = 1 Then
+            If gudt項目Data_In(8).intFlag = 1 Then
                 dtbErr.Columns.Add("BUMON").Caption = Trim(.mstrHeaderNm3)
             End If
             dtbErr.Columns.Add("CD").Caption = Trim(.mstrHeaderNm4)
