@@ -50,12 +50,12 @@ Partial Public Class mFrmH1286MT
         Dim intRC As Integer
 
         Select Case e
-            Case 1
+            Case C_終了
                 Me.Close()
 
-            Case 3
+            Case C_中止
                 sub画面初期化()
-            Case 5
+            Case C_表示
                 Dim FrmRptPrint As mFrmRptPrint
                 FrmRptPrint = New mFrmRptPrint
                 ' F5, F6 and F7 open the same print form. Only gintPrintType differs: 1, 2 or 3.
@@ -63,7 +63,7 @@ Partial Public Class mFrmH1286MT
                 FrmRptPrint.ShowDialog()
                 FrmRptPrint.Dispose()
                 FrmRptPrint = Nothing
-            Case 6
+            Case C_印字
                 Dim FrmRptPrint As mFrmRptPrint
                 FrmRptPrint = New mFrmRptPrint
                 gintPrintType = 2
@@ -85,7 +85,7 @@ Partial Public Class mFrmH1286MT
                     End If
                 End With
                 CntFP.cntsubFP_Disp(5)
-            Case 7
+            Case C_ＰＤＦ
                 Dim FrmRptPrint As mFrmRptPrint
                 FrmRptPrint = New mFrmRptPrint
                 With gobjCommDB
@@ -103,9 +103,9 @@ Partial Public Class mFrmH1286MT
                     FrmRptPrint.Dispose()
                     FrmRptPrint = Nothing
                 End If
-            Case 8
+            Case C_ＣＳＶ
                 subＣＳＶ書出処理()
-            Case 11
+            Case C_検索
                 ' If selecting a file fails or is cancelled, the screen is reset before any key
                 ' flags change.
                 If FncCSV検索処理() = False Then
@@ -117,27 +117,27 @@ Partial Public Class mFrmH1286MT
 
                 ' After a file is chosen, only F1, F3 and F10 stay enabled. The order is forced:
                 ' F11 selects, F10 reads and counts, F12 applies.
-                Fkey(1) = True
-                Fkey(3) = True
-                Fkey(5) = False
-                Fkey(6) = False
-                Fkey(7) = False
-                Fkey(8) = False
-                Fkey(10) = True
-                Fkey(11) = False
-                Fkey(12) = False
-                Fkey(13) = False
-                Fkey(19) = False
-                Fkey(20) = False
-                Fkey(21) = False
-                Fkey(22) = False
-                Fkey(17) = False
+                Fkey(C_終了) = True
+                Fkey(C_中止) = True
+                Fkey(C_表示) = False
+                Fkey(C_印字) = False
+                Fkey(C_ＰＤＦ) = False
+                Fkey(C_ＣＳＶ) = False
+                Fkey(C_読込) = True
+                Fkey(C_検索) = False
+                Fkey(C_実行) = False
+                Fkey(C_担当) = False
+                Fkey(C_In変更) = False
+                Fkey(C_In定義) = False
+                Fkey(C_Out変更) = False
+                Fkey(C_Out定義) = False
+                Fkey(C_設定) = False
 
                 ' Every Fkey flag is set first, and only then is subFkey_Function called.
                 subFkey_Function()
-                CntFP.cntsubFP_Focus(10)
+                CntFP.cntsubFP_Focus(C_読込)
 
-            Case 10
+            Case C_読込
                 ' If reading the file fails, the whole screen is reset and no key flags are
                 ' changed.
                 If FncCSV読込処理(gstrCSV_File_Name) = False Then
@@ -146,48 +146,48 @@ Partial Public Class mFrmH1286MT
                 End If
                 lblOK_Co.Text = Format(gintOK_Co, "#0")
                 lblNG_Co.Text = Format(gintNG_Co, "#0")
-                Fkey(1) = True
-                Fkey(3) = True
+                Fkey(C_終了) = True
+                Fkey(C_中止) = True
                 ' F5 to F8 print or export the rejected rows, so they are enabled only when at
                 ' least one row was rejected.
                 If gintNG_Co = 0 Then
-                    Fkey(5) = False
-                    Fkey(6) = False
-                    Fkey(7) = False
-                    Fkey(8) = False
+                    Fkey(C_表示) = False
+                    Fkey(C_印字) = False
+                    Fkey(C_ＰＤＦ) = False
+                    Fkey(C_ＣＳＶ) = False
                 Else
-                    Fkey(5) = True
-                    Fkey(6) = True
-                    Fkey(7) = True
-                    Fkey(8) = True
+                    Fkey(C_表示) = True
+                    Fkey(C_印字) = True
+                    Fkey(C_ＰＤＦ) = True
+                    Fkey(C_ＣＳＶ) = True
                 End If
-                Fkey(10) = False
-                Fkey(11) = False
+                Fkey(C_読込) = False
+                Fkey(C_検索) = False
                 ' F12 applies the accepted rows, so it stays disabled when no row passed the
                 ' checks.
                 If gintOK_Co = 0 Then
-                    Fkey(12) = False
+                    Fkey(C_実行) = False
                 Else
-                    Fkey(12) = True
+                    Fkey(C_実行) = True
                 End If
-                Fkey(13) = False
-                Fkey(19) = False
-                Fkey(20) = False
-                Fkey(21) = False
-                Fkey(22) = False
-                Fkey(17) = False
+                Fkey(C_担当) = False
+                Fkey(C_In変更) = False
+                Fkey(C_In定義) = False
+                Fkey(C_Out変更) = False
+                Fkey(C_Out定義) = False
+                Fkey(C_設定) = False
 
                 subFkey_Function()
-                CntFP.cntsubFP_Focus(12)
+                CntFP.cntsubFP_Focus(C_実行)
 
-            Case 12
+            Case C_実行
                 sub実行処理()
 
-            Case 13
+            Case C_担当
                 mblnChk_Cancel = True
                 subHome_Key_Down(0)
 
-            Case 17
+            Case C_設定
                 Dim Frm As FrmH1286MT_設定
 
                 Frm = New FrmH1286MT_設定
@@ -197,7 +197,7 @@ Partial Public Class mFrmH1286MT
                 ' 1.
                 CntFP.cntsubFP_Disp(1)
 
-            Case 19
+            Case C_In変更
                 ' F19 to F22 open the same change form. F19 and F20 pass the input screen
                 ' definition and F21 and F22 the output one. F20 and F22 open it read-only.
                 Dim Frm As FrmH1286MT_変更
@@ -210,7 +210,7 @@ Partial Public Class mFrmH1286MT
                 Frm = Nothing
                 CntFP.cntsubFP_Disp(1)
 
-            Case 20
+            Case C_In定義
                 Dim Frm As FrmH1286MT_変更
 
                 Frm = New FrmH1286MT_変更
@@ -221,7 +221,7 @@ Partial Public Class mFrmH1286MT
                 Frm = Nothing
                 CntFP.cntsubFP_Disp(1)
 
-            Case 21
+            Case C_Out変更
                 Dim Frm As FrmH1286MT_変更
 
                 Frm = New FrmH1286MT_変更
@@ -232,7 +232,7 @@ Partial Public Class mFrmH1286MT
                 Frm = Nothing
                 CntFP.cntsubFP_Disp(1)
 
-            Case 22
+            Case C_Out定義
                 Dim Frm As FrmH1286MT_変更
 
                 Frm = New FrmH1286MT_変更

@@ -646,9 +646,9 @@ Partial Public Class mFrmH1286MT
                         ' The folder is remembered only after headings and all rows were written.
                         gstrIniCSV_WRITE_PATHLast = gobjCommDB.mstrCSV_Write_Path
 
-                        ' Fkey(12) is turned off after a successful run, and subFkey_Function
+                        ' Fkey(C_実行) is turned off after a successful run, and subFkey_Function
                         ' applies the new key state.
-                        Fkey(12) = False
+                        Fkey(C_実行) = False
                         Call subFkey_Function()
 
                     End If

@@ -293,10 +293,10 @@ Partial Public Class mFrmH1286MT
         gFrm店舗選択.subProc_Ｇ全解除()
 
         'ファンクションキーの設定
-        Fkey(1) = True : Fkey(3) = True : Fkey(5) = False : Fkey(6) = False
-        Fkey(7) = False : Fkey(8) = False : Fkey(10) = False : Fkey(9) = False
-        Fkey(11) = True : Fkey(12) = False : Fkey(13) = True
-        Fkey(17) = True : Fkey(19) = True : Fkey(20) = True : Fkey(21) = True : Fkey(22) = True
+        Fkey(C_終了) = True : Fkey(C_中止) = True : Fkey(C_表示) = False : Fkey(C_印字) = False
+        Fkey(C_ＰＤＦ) = False : Fkey(C_ＣＳＶ) = False : Fkey(C_読込) = False : Fkey(C_確認) = False
+        Fkey(C_検索) = True : Fkey(C_実行) = False : Fkey(C_担当) = True
+        Fkey(C_設定) = True : Fkey(C_In変更) = True : Fkey(C_In定義) = True : Fkey(C_Out変更) = True : Fkey(C_Out定義) = True
         subFkey_Function()
 
         'プログレスバーの設定
