@@ -123,7 +123,7 @@ Partial Public Class mFrmH1286MT
                     End If
                 End With
 
-                ' The reader may already have been closed at 107 if the failure came from the
+                ' The reader may already have been closed above if the failure came from the
                 ' conversion. Closing a StreamReader twice does not throw.
                 sr.Close()
 

@@ -53,7 +53,6 @@ Partial Public Class mFrmH1286MT
     Public mstr画面定義_InFile As String = "\INI\H1286MT_In_商品CSV取込.xml"
     Public mstr画面定義_OutFile As String = "\INI\H1286MT_Out_商品CSV書出.xml"
     Public mstrXml画面定義_File As String
-    '②エンコード処理を追加（下の行）
     Public Shift_JIS As Encoding = Encoding.GetEncoding("Shift_JIS")
     ''' <summary>
     ''' Both definition fields are typed XmlData, so this one serializer fits either file.

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Text
 
-''' <summary>Shift+F7 ＩＮ変更, Shift+F8 ＩＮ定義, Shift+F9 Ｏｕｔ変更, Shift+F10 Ｏｕｔ定義 (JOBS #13-#16).</summary>
+''' <summary>Shift+F7 ＩＮ変更, Shift+F8 ＩＮ定義, Shift+F9 Ｏｕｔ変更, Shift+F10 Ｏｕｔ定義.</summary>
 Public Class DefinitionTests
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>F11 検索 and F10 読込 (JOBS #2, #3): the file checks and the row checks.</summary>
+''' <summary>F11 検索 and F10 読込: the file checks and the row checks.</summary>
 Public Class ImportTests
 
     <Fact>

@@ -1,7 +1,7 @@
 Imports System.Diagnostics
 Imports System.IO
 
-''' <summary>F5 ｴﾗｰ表示, F6 ｴﾗｰ印字, F7 ｴﾗｰＰＤＦ (JOBS #6-#8) after an import with two error rows and one good row.</summary>
+''' <summary>F5 ｴﾗｰ表示, F6 ｴﾗｰ印字, F7 ｴﾗｰＰＤＦ after an import with two error rows and one good row.</summary>
 Public Class ReportTests
 
     '  imports a file whose rows 1 and 3 are errors (bad check digit, unknown 部門) and row 2 is good

@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Shift+F5 設定 (JOBS #12).</summary>
+''' <summary>Shift+F5 設定.</summary>
 Public Class SettingsTests
 
     <Fact>
