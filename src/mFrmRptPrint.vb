@@ -33,11 +33,11 @@ Public Class mFrmRptPrint
         '------ファンクションキー
         CntFP.mcntFP_Init()
         If gintPrintType = 1 Then
-            CntFP.mcntFPintF_FUNC(1) = True
-            CntFP.mcntFPstrL_NAME(1) = "F1"
-            CntFP.mcntFPstrB_NAME(1) = "終了"
-            CntFP.mcntFPcolBColor(1) = Color.LightCoral
-            CntFP.mcntFPcolFColor(1) = Color.Black
+            CntFP.mcntFPintF_FUNC(C_終了) = True
+            CntFP.mcntFPstrL_NAME(C_終了) = "F1"
+            CntFP.mcntFPstrB_NAME(C_終了) = "終了"
+            CntFP.mcntFPcolBColor(C_終了) = Color.LightCoral
+            CntFP.mcntFPcolFColor(C_終了) = Color.Black
         End If
         CntFP.cntsubFP_Disp(1)
 
@@ -124,7 +124,7 @@ Public Class mFrmRptPrint
 
     Private Sub CntFP_cntFkey_Down(ByVal e As Integer) Handles CntFP.cntFkey_Down
         Select Case e
-            Case 1
+            Case C_終了
                 Me.Close()
         End Select
     End Sub
